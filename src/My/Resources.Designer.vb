@@ -1,0 +1,41 @@
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up the images in My/Resources.resx.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("BMI_Tester.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property bmi() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("bmi"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property bmi2() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("bmi2"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
