@@ -1,0 +1,3 @@
+Public Class frmBTHelp
+
+End Class
