@@ -41,6 +41,7 @@ Public Class frmMain
         ElseIf system = "i" Then
             bmi.Default.system = "imperial"
         End If
+        bmi.Default.Save()
     End Sub
     'Calculate BMI value'
     Private Sub cmdCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalculate.Click
