@@ -17,7 +17,7 @@ Public Class FormTests
         Return f.txtResult.Text
     End Function
 
-    Private Shared Function OpenForm(Of T As Form)() As T
+    Private Shared Function FindAndClose(Of T As Form)() As T
         Dim found = Application.OpenForms.OfType(Of T)().Single()
         found.Close()
         Return found
@@ -156,7 +156,7 @@ Public Class FormTests
     Public Sub HelpItemOpensHelpWindow()
         Using f = Open("metric")
             f.mnuIBTHelp.PerformClick()
-            Dim help = OpenForm(Of frmBTHelp)()
+            Dim help = FindAndClose(Of frmBTHelp)()
             Assert.Contains("File > System", help.lblHelp.Text)
             Assert.Contains("Obese: 30", help.lblHelp.Text)
         End Using
@@ -166,7 +166,7 @@ Public Class FormTests
     Public Sub InfoItemOpensInfoWindow()
         Using f = Open("metric")
             f.mnuIInfo.PerformClick()
-            Dim info = OpenForm(Of frmInfo)()
+            Dim info = FindAndClose(Of frmInfo)()
             Assert.Contains("BMI-Tester", info.lblInfo.Text)
             Assert.Contains("3.1", info.lblInfo.Text)
         End Using
